@@ -1,0 +1,50 @@
+Partial Class Frmgeojapan
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents op2 As System.Windows.Forms.Label
+    Public WithEvents op3 As System.Windows.Forms.Label
+    Public WithEvents op4 As System.Windows.Forms.Label
+    Public WithEvents op5 As System.Windows.Forms.Label
+    Public WithEvents op6 As System.Windows.Forms.Label
+    Public WithEvents op7 As System.Windows.Forms.Label
+    Public WithEvents op1 As System.Windows.Forms.Label
+    Public WithEvents image10 As System.Windows.Forms.PictureBox
+    Public WithEvents keng46 As System.Windows.Forms.PictureBox
+    Public WithEvents keng40 As System.Windows.Forms.PictureBox
+    Public WithEvents keng45 As System.Windows.Forms.PictureBox
+    Public WithEvents keng34 As System.Windows.Forms.PictureBox
+    Public WithEvents keng41 As System.Windows.Forms.PictureBox
+    Public WithEvents keng44 As System.Windows.Forms.PictureBox
+    Public WithEvents keng42 As System.Windows.Forms.PictureBox
+    Public WithEvents keng43 As System.Windows.Forms.PictureBox
+    Public WithEvents keng31 As System.Windows.Forms.PictureBox
+    Public WithEvents keng38 As System.Windows.Forms.PictureBox
+    Public WithEvents keng39 As System.Windows.Forms.PictureBox
+    Public WithEvents keng33 As System.Windows.Forms.PictureBox
+    Public WithEvents keng35 As System.Windows.Forms.PictureBox
+    Public WithEvents keng25 As System.Windows.Forms.PictureBox
+    Public WithEvents keng37 As System.Windows.Forms.PictureBox
+    Public WithEvents keng22 As System.Windows.Forms.PictureBox
+    Public WithEvents keng7 As System.Windows.Forms.PictureBox
+    Public WithEvents keng21 As System.Windows.Forms.PictureBox
+    Public WithEvents keng30 As System.Windows.Forms.PictureBox
+    Public WithEvents keng24 As System.Windows.Forms.PictureBox
+    Public WithEvents keng26 As System.Windows.Forms.PictureBox
+    Public WithEvents keng27 As System.Windows.Forms.PictureBox
+    Public WithEvents keng36 As System.Windows.Forms.PictureBox
+    Public WithEvents keng32 As System.Windows.Forms.PictureBox
+    Public WithEvents keng28 As System.Windows.Forms.PictureBox
+    Public WithEvents keng29 As System.Windows.Forms.PictureBox
+    Public WithEvents keng8 As System.Windows.Forms.PictureBox
+    Public WithEvents keng4 As System.Windows.Forms.PictureBox
+    Public WithEvents keng6 As System.Windows.Forms.PictureBox
+    Public WithEvents keng5 As System.Windows.Forms.PictureBox
+    Public WithEvents keng2 As System.Windows.Forms.PictureBox
+    Public WithEvents keng3 As System.Windows.Forms.PictureBox
+    Public WithEvents keng1 As System.Windows.Forms.PictureBox
+    Public WithEvents keng19 As System.Windows.Forms.PictureBox
+    Public WithEvents keng20 As System.Windows.Forms.PictureBox
+    Public WithEvents keng18 As System.Windows.Forms.PictureBox
+    Public WithEvents keng23 As System.Windows.Forms.PictureBox
+    Public WithEvents keng17 As System.Windows.Forms.PictureBox
+End Class

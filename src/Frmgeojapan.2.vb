@@ -1,0 +1,3 @@
+Partial Friend Class Frmgeojapan
+    Inherits System.Windows.Forms.Form
+End Class

@@ -59,7 +59,7 @@ L0:
         '動画
         If LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "wmv" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "mpg" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "avi" Then
             Image1.SizeMode = PictureBoxSizeMode.AutoSize
-            Image1.Image = System.Drawing.Bitmap.FromFile(CurDir() & "\predata\doga.png")
+            Image1.Image = LoadPicture(CurDir() & "\predata\doga.png")
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             Image1.Width = 130
             Image1.Height = 100
@@ -82,7 +82,7 @@ L0:
         ' AutoSize makes the box take the image's own size, which is read into w and h before
         ' switching to StretchImage.
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
-        Image1.Image = System.Drawing.Bitmap.FromFile(SHOKI.PFLNAME) '読み取る
+        Image1.Image = LoadPicture(SHOKI.PFLNAME) '読み取る
 		Dim w As Short
         w = Image1.Width
 		Dim h As Short

@@ -34,34 +34,13 @@ Partial Class FrmPref
         glist.Text = "画像リスト"
 
         Dim I As Short
-        Dim J As Short
         If FF = 1 Then
             Refresh()
             ' FF = 1 commits the moved point: the new AX/AY position and BNNAME label go into row
             ' CHG.
             A(CHG, 1) = CStr(AX)
             A(CHG, 2) = CStr(AY)
-            mesb(CHG).AutoSize = True
-            mesb(CHG).Text = BNNAME
-            ' AutoSize is turned on only to measure the label's text width, then turned off so the
-            ' height can be fixed at 13 while keeping that width.
-            J = CShort(mesb(CHG).Width)
-            mesb(CHG).AutoSize = False
-            mesb(CHG).Height = 13
-            mesb(CHG).Width = J
-            ' The mark icon is offset 5 px up and left from the point's coordinates.
-            marub(CHG).Left = AX - 5
-            marub(CHG).Top = AY - 5
-            ' Mark type 0 puts the label above-right of the point; any other type puts it level
-            ' and to the right.
-            If Val(A(CHG, 3)) = 0 Then
-                mesb(CHG).Left = AX + 5
-                mesb(CHG).Top = AY - 15
-            Else
-                mesb(CHG).Left = AX + 7
-                mesb(CHG).Top = AY - 7
-
-            End If
+            MARKSET()
             cmt.Text = KENNAME
 
         Else
@@ -107,16 +86,7 @@ Partial Class FrmPref
         Next
         FileClose(1)
 
-        ' Starts at 1 to skip the header row.
-        For I = 1 To MSU
-            If Val(A(I, 3)) = 0 Then
-                marub(I).Image = System.Drawing.Image.FromFile(CurDir() & "\predata\red.png")
-            Else
-                marub(I).Image = System.Drawing.Image.FromFile(CurDir() & "\predata\arrow.png")
-            End If
-            marub(I).Visible = True
-            mesb(I).Visible = True
-        Next
+        MARKSHOW()
 
 
         Command1.Visible = False
@@ -129,6 +99,104 @@ Partial Class FrmPref
         DX = 0
         DY = 0
 
+    End Sub
+
+    ''' <summary>
+    ''' Lays out point CHG: its marker at (AX, AY) and its caption BNNAME beside it.
+    ''' </summary>
+    Private Sub MARKSET()
+        Dim J As Short
+        mesb(CHG).AutoSize = True
+        mesb(CHG).Text = BNNAME
+        ' AutoSize is turned on only to measure the label's text width, then turned off so the
+        ' height can be fixed at 13 while keeping that width.
+        J = CShort(mesb(CHG).Width)
+        mesb(CHG).AutoSize = False
+        mesb(CHG).Height = 13
+        mesb(CHG).Width = J
+        ' The mark icon is offset 5 px up and left from the point's coordinates.
+        marub(CHG).Left = AX - 5
+        marub(CHG).Top = AY - 5
+        ' Mark type 0 puts the label above-right of the point; any other type puts it level
+        ' and to the right.
+        If Val(A(CHG, 3)) = 0 Then
+            mesb(CHG).Left = AX + 5
+            mesb(CHG).Top = AY - 15
+        Else
+            mesb(CHG).Left = AX + 7
+            mesb(CHG).Top = AY - 7
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the markers of points 1 to MSU, each with the picture of its mark type.
+    ''' </summary>
+    Private Sub MARKSHOW()
+        Dim I As Short
+        ' Starts at 1 to skip the header row.
+        For I = 1 To MSU
+            If Val(A(I, 3)) = 0 Then
+                marub(I).Image = LoadPicture(CurDir() & "\predata\red.png")
+            Else
+                marub(I).Image = LoadPicture(CurDir() & "\predata\arrow.png")
+            End If
+            marub(I).Visible = True
+            mesb(I).Visible = True
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Lays out points 1 to MSU from A; all other markers are hidden.
+    ''' </summary>
+    Private Sub MARKALL()
+        Dim I As Short
+        For I = 0 To 50
+            marub(I).Visible = False
+            mesb(I).Visible = False
+        Next
+        For I = 1 To MSU
+            CHG = I
+            AX = Val(A(I, 1))
+            AY = Val(A(I, 2))
+            BNNAME = A(I, 4)
+            MARKSET()
+        Next
+        MARKSHOW()
+    End Sub
+
+    Private Sub FrmPref_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        Dim I As Short
+
+        ' kdata.csv: row 0 is the header, rows 1 to MSU the points, six fields a row.
+        FileOpen(1, CurDir() & "\predata\" & KENNAME & "\kdata.csv", OpenMode.Input)
+        MSU = -1
+        Do While Not EOF(1)
+            MSU = MSU + 1
+            For I = 1 To 6
+                Input(1, A(MSU, I))
+            Next
+        Loop
+        FileClose(1)
+
+        ' The map fills the 720x540 area under the menu.
+        mmap.SizeMode = PictureBoxSizeMode.StretchImage
+        mmap.SetBounds(0, 24, 720, 540)
+        mmap.Image = LoadPicture(CurDir() & "\predata\" & KENNAME & "\kmap.png")
+
+        MARKALL()
+        glist.Items.Clear()
+        For I = 0 To MSU
+            glist.Items.Add(A(I, 4))
+        Next
+
+        FF = 0
+        PH = 0
+        PHVD = 0
+        Command4.Text = "●消す"
+        Command1.Visible = False
+        nmchg.Visible = False
+        maph_Click(Nothing, Nothing)
     End Sub
 
     Private Sub kaku_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kaku.Click
@@ -146,7 +214,7 @@ Partial Class FrmPref
         If kaku.ForeColor = System.Drawing.Color.Silver Or mkaku.ForeColor = System.Drawing.Color.Silver Then Exit Sub
 
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
-        Image1.Image = System.Drawing.Image.FromFile(HJNAME)
+        Image1.Image = LoadPicture(HJNAME)
 
         ' SKR is the scale in tenths. Below 10 it steps by 2; above 10 it steps by 4 (10 becomes
         ' 14, then 18). With GENX = 720, SKR 14 gives a width of 1008.
@@ -327,9 +395,9 @@ Partial Class FrmPref
 
             For I = 1 To MSU
                 If Val(A(I, 3)) = 0 Then
-                    marub(I).Image = System.Drawing.Image.FromFile(CurDir() & "\predata\red.png")
+                    marub(I).Image = LoadPicture(CurDir() & "\predata\red.png")
                 Else
-                    marub(I).Image = System.Drawing.Image.FromFile(CurDir() & "\predata\arrow.png")
+                    marub(I).Image = LoadPicture(CurDir() & "\predata\arrow.png")
                 End If
                 marub(I).Visible = True
                 mesb(I).Visible = True

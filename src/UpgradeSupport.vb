@@ -5,4 +5,17 @@ Module UpgradeSupport
 	''' One DAO engine shared by the whole program, made when this module is first used.
 	''' </summary>
 	Friend DAODBEngine_definst As New DAO.DBEngine
+
+	' VB6 の色定数 (OLE カラー)
+	Public Const vbBlack As Integer = &H0
+	Public Const vbRed As Integer = &HFF
+
+	''' <summary>
+	''' Loads a picture from a path written with "\" as the code writes them. GDI+ under Mono
+	''' takes only the system's own separator, so the path is given that one first; on Windows
+	''' nothing changes.
+	''' </summary>
+	Public Function LoadPicture(ByVal FileName As String) As System.Drawing.Image
+		Return System.Drawing.Image.FromFile(Replace(FileName, "\", System.IO.Path.DirectorySeparatorChar))
+	End Function
 End Module

@@ -47,16 +47,21 @@ Public Class MainWindowTests
         Using h As New Harness()
             Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "geojapan.exe")
             Dim start As New ProcessStartInfo("mono", """" & exe & """") With {.WorkingDirectory = h.Root, .UseShellExecute = False}
+            Dim before As String() = Xdotool("search --name ^My").Split(CChar(vbLf))
             Using p As Process = Process.Start(start)
-                Dim window As String = ""
+                Dim window As String = Nothing
                 For i As Integer = 1 To 60
-                    window = Xdotool("search --name ^My").Trim()
-                    If window <> "" Then Exit For
+                    window = Xdotool("search --name ^My").Split(CChar(vbLf)).Except(before).FirstOrDefault()
+                    If window IsNot Nothing Then Exit For
                     Threading.Thread.Sleep(500)
                 Next
                 Assert.False(p.HasExited)
-                Xdotool("mousemove --window " & window.Split(CChar(vbLf))(0) & " 20 10 click 1")
-                Assert.True(p.WaitForExit(20000))
+                ' The window may show before its menu takes clicks, so the click is repeated.
+                For i As Integer = 1 To 20
+                    Xdotool("mousemove --window " & window & " 20 10 click 1")
+                    If p.WaitForExit(1000) Then Exit For
+                Next
+                Assert.True(p.HasExited)
                 Assert.Equal(0, p.ExitCode)
             End Using
         End Using

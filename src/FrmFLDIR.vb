@@ -59,7 +59,7 @@ L0:
         '動画
         If LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "wmv" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "mpg" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "avi" Then
             Image1.SizeMode = PictureBoxSizeMode.AutoSize
-            Image1.Image = LoadPicture(CurDir() & "\predata\doga.png")
+            ShowPicture(Image1, CurDir() & "\predata\doga.png")
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             Image1.Width = 130
             Image1.Height = 100
@@ -82,7 +82,7 @@ L0:
         ' AutoSize makes the box take the image's own size, which is read into w and h before
         ' switching to StretchImage.
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
-        Image1.Image = LoadPicture(SHOKI.PFLNAME) '読み取る
+        ShowPicture(Image1, SHOKI.PFLNAME) '読み取る
 		Dim w As Short
         w = Image1.Width
 		Dim h As Short
@@ -195,6 +195,8 @@ L0:
             'fllist.Length はゼロ基
             Dim fll As Short
             For fll = 0 To SHOKI.FLSU
+                ' The paths carry the separator this code works with, "\", where the system joins with another.
+                fllist(fll) = Replace(fllist(fll), System.IO.Path.DirectorySeparatorChar, "\")
                 ' This check is case-sensitive, unlike the extension checks.
                 If Microsoft.VisualBasic.Right(fllist(fll), 8) <> "kmap.png" Then
                     Dim i As Short

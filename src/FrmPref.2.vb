@@ -165,7 +165,7 @@ Partial Friend Class FrmPref
         SHOKI.SVNAME = CurDir() & "\predata\" & SHOKI.KENNAME
 
         Me.Text = SHOKI.KENNAME & " > " & SHOKI.A(Index, 4)
-        Image1.Image = LoadPicture(SHOKI.PFLNAME)
+        ShowPicture(Image1, SHOKI.PFLNAME)
         ' Under AutoSize, the box size now equals the picture's pixel size.
         nax = Image1.Width
         nay = Image1.Height
@@ -251,7 +251,7 @@ Partial Friend Class FrmPref
         Exit Sub
 eeeee:
         ' If white.png loads, the code that follows sizes the frame from it.
-        Me.Image1.Image = LoadPicture(CurDir() & "\predata\white.png")
+        ShowPicture(Image1, CurDir() & "\predata\white.png")
         MessageBox.Show("フォルダ(" & SHOKI.KENNAME & ")に画像データがありません", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
         Resume Next
 
@@ -278,7 +278,7 @@ eeeee:
         SHOKI.SVNAME = CurDir() & "\predata\" & SHOKI.KENNAME
 
         Me.Text = SHOKI.KENNAME & " > " & SHOKI.A(Index, 4)
-        Image1.Image = LoadPicture(SHOKI.PFLNAME)
+        ShowPicture(Image1, SHOKI.PFLNAME)
         nax = Image1.Width
         nay = Image1.Height
         SHOKI.SKR = 10
@@ -352,7 +352,7 @@ eeeee:
         Me.Cursor = Cursors.Arrow
         Exit Sub
 eeeee:
-        Me.Image1.Image = LoadPicture(CurDir() & "\predata\white.png")
+        ShowPicture(Image1, CurDir() & "\predata\white.png")
         MessageBox.Show("フォルダ(" & SHOKI.KENNAME & ")に画像データがありません", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
         Resume Next
     End Sub
@@ -467,7 +467,7 @@ eeeee:
         Image1.Visible = False
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
 
-        Image1.Image = LoadPicture(SHOKI.PFLNAME)
+        ShowPicture(Image1, SHOKI.PFLNAME)
         nax = Image1.Width
         nay = Image1.Height
 
@@ -623,7 +623,7 @@ eeeee:
             Exit Sub
         End If
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
-        Image1.Image = LoadPicture(SHOKI.HJNAME)
+        ShowPicture(Image1, SHOKI.HJNAME)
         ' Above 100% each step is 4 tenths, otherwise 2. For example, 14 goes to 10 and 10 goes to
         ' 8.
         SHOKI.SKR = SHOKI.SKR - 2

@@ -129,7 +129,7 @@ Partial Friend Class FrmPref
             Image1.SizeMode = PictureBoxSizeMode.AutoSize
             ' The view goes back to the fitted size, so that the point can be placed against the
             ' unzoomed image.
-            Image1.Image = LoadPicture(SHOKI.PFLNAME)
+            ShowPicture(Image1, SHOKI.PFLNAME)
             SHOKI.SKR = 10
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             Image1.Width = SHOKI.GENX
@@ -198,7 +198,7 @@ Partial Friend Class FrmPref
         Else
             'バックで元画像の大きさで固定
             Image1.SizeMode = PictureBoxSizeMode.AutoSize
-            Image1.Image = LoadPicture(SHOKI.PFLNAME)
+            ShowPicture(Image1, SHOKI.PFLNAME)
             'バックに保存
             ax = Image1.Width
             ay = Image1.Height
@@ -270,7 +270,7 @@ Partial Friend Class FrmPref
         '元の画像を表示 コピー
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
         SHOKI.PFLNAME = CurDir() & "\predata\" & SHOKI.KENNAME & "\" & SHOKI.A(SHOKI.CHG, 5)
-        Image1.Image = LoadPicture(SHOKI.PFLNAME)
+        ShowPicture(Image1, SHOKI.PFLNAME)
         'バックに保存
         ax = Image1.Width
         ay = Image1.Height
@@ -319,7 +319,7 @@ Partial Friend Class FrmPref
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
         ' The file is reloaded at its own size and then stretched back to GENX and GENY. Setting
         ' SKR to 10 also turns off dragging.
-        Image1.Image = LoadPicture(SHOKI.HJNAME)
+        ShowPicture(Image1, SHOKI.HJNAME)
         SHOKI.SKR = 10
         Image1.SizeMode = PictureBoxSizeMode.StretchImage
         Image1.Width = SHOKI.GENX
@@ -364,7 +364,7 @@ Partial Friend Class FrmPref
             If mkaku.ForeColor = System.Drawing.Color.Silver Then Exit Sub
             '拡大 バックデータがそのまま
             Image1.SizeMode = PictureBoxSizeMode.AutoSize
-            Image1.Image = LoadPicture(SHOKI.HJNAME)
+            ShowPicture(Image1, SHOKI.HJNAME)
             For ka = 1 To 100
                 SHOKI.SKR = 10 + (2 * ka)
                 Image1.SizeMode = PictureBoxSizeMode.StretchImage
@@ -434,7 +434,7 @@ Partial Friend Class FrmPref
         If SHOKI.JF > SHOKI.FN Then SHOKI.JF = 1
         SHOKI.HJNAME = SHOKI.fl(SHOKI.JF)
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
-        Image1.Image = LoadPicture(SHOKI.HJNAME)
+        ShowPicture(Image1, SHOKI.HJNAME)
         'バックに保存
         ax = Image1.Width
         ay = Image1.Height
@@ -512,7 +512,7 @@ Partial Friend Class FrmPref
         If SHOKI.JF < 1 Then SHOKI.JF = SHOKI.FN
         SHOKI.HJNAME = SHOKI.fl(SHOKI.JF)
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
-        Image1.Image = LoadPicture(SHOKI.HJNAME)
+        ShowPicture(Image1, SHOKI.HJNAME)
         'バックに保存
         ax = Image1.Width
         ay = Image1.Height
@@ -600,7 +600,7 @@ Partial Friend Class FrmPref
         SHOKI.PFLNAME = CurDir() & "\predata\" & SHOKI.KENNAME & "\" & SHOKI.A(SHOKI.CHG, 5)
         SHOKI.SVNAME = CurDir() & "\predata\" & SHOKI.KENNAME
         Me.Text = SHOKI.KENNAME & " > " & SHOKI.A(SHOKI.CHG, 4)
-        Image1.Image = LoadPicture(SHOKI.PFLNAME)
+        ShowPicture(Image1, SHOKI.PFLNAME)
         'バックに保存
         ax = Image1.Width
         ay = Image1.Height
@@ -669,7 +669,7 @@ Partial Friend Class FrmPref
         Exit Sub
 
 NDTA:
-        Image1.Image = LoadPicture(CurDir() & "\predata\white.png")
+        ShowPicture(Image1, CurDir() & "\predata\white.png")
         MessageBox.Show("フォルダ(" & SHOKI.KENNAME & ")に画像データがありません", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         Resume Next
     End Sub

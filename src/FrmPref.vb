@@ -214,7 +214,7 @@ Partial Class FrmPref
         If kaku.ForeColor = System.Drawing.Color.Silver Or mkaku.ForeColor = System.Drawing.Color.Silver Then Exit Sub
 
         Image1.SizeMode = PictureBoxSizeMode.AutoSize
-        Image1.Image = LoadPicture(HJNAME)
+        ShowPicture(Image1, HJNAME)
 
         ' SKR is the scale in tenths. Below 10 it steps by 2; above 10 it steps by 4 (10 becomes
         ' 14, then 18). With GENX = 720, SKR 14 gives a width of 1008.

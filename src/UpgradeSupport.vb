@@ -18,4 +18,13 @@ Module UpgradeSupport
 	Public Function LoadPicture(ByVal FileName As String) As System.Drawing.Image
 		Return System.Drawing.Image.FromFile(Replace(FileName, "\", System.IO.Path.DirectorySeparatorChar))
 	End Function
+
+	''' <summary>
+	''' Shows a picture in box. A box in AutoSize takes the picture's size at once, as on Windows;
+	''' Mono sizes a hidden box only when it is shown again.
+	''' </summary>
+	Public Sub ShowPicture(ByVal box As System.Windows.Forms.PictureBox, ByVal FileName As String)
+		box.Image = LoadPicture(FileName)
+		If box.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize Then box.Size = box.PreferredSize
+	End Sub
 End Module

@@ -52,33 +52,32 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
                 Array.Sort(below, StringComparer.OrdinalIgnoreCase)
                 folders.Clear()
                 Items.Clear()
-                ' Each folder above ends where a separator stands in the path.
+                ' The folders above end at each separator; the root keeps its own.
                 Dim depth As Integer = 0
-                For i As Integer = 0 To value.Length - 1
-                    If value(i) = "\"c Or value(i) = "/"c Then
-                        Dim above As String = value.Substring(0, If(i = 0 Or value(i - 1) = ":"c, i + 1, i))
-                        If i < value.Length - 1 Then
-                            folders.Add(above)
-                            Items.Add(New String(" "c, depth * 2) & above.Substring(above.LastIndexOfAny({"\"c, "/"c}, Math.Max(above.Length - 2, 0)) + 1))
-                            depth += 1
-                        End If
+                For i As Integer = 0 To value.Length - 2
+                    If value(i) = "\"c OrElse value(i) = "/"c Then
+                        AddFolder(value.Substring(0, If(i = 0 OrElse value(i - 1) = ":"c, i + 1, i)), depth)
+                        depth += 1
                     End If
                 Next
-                Dim here As String = value.TrimEnd("\"c, "/"c)
-                If here = "" Or here.EndsWith(":") Then here = value
-                folders.Add(here)
-                Items.Add(New String(" "c, depth * 2) & System.IO.Path.GetFileName(here.TrimEnd("\"c, "/"c)))
-                SelectedIndex = Items.Count - 1
+                AddFolder(value, depth)
+                SelectedIndex = depth
                 For Each d As String In below
-                    folders.Add(here.TrimEnd("\"c, "/"c) & System.IO.Path.DirectorySeparatorChar & System.IO.Path.GetFileName(d))
-                    Items.Add(New String(" "c, (depth + 1) * 2) & System.IO.Path.GetFileName(d))
+                    AddFolder(IO.Path.Combine(value, IO.Path.GetFileName(d)), depth + 1)
                 Next
-                If here <> current Then
-                    current = here
+                If value <> current Then
+                    current = value
                     RaiseEvent Change(Me, EventArgs.Empty)
                 End If
             End Set
         End Property
+
+        Private Sub AddFolder(ByVal folder As String, ByVal depth As Integer)
+            folders.Add(folder)
+            Dim name As String = folder.TrimEnd("\"c, "/"c)
+            name = name.Substring(name.LastIndexOfAny({"\"c, "/"c}) + 1)
+            Items.Add(New String(" "c, depth * 2) & If(name = "", folder, name))
+        End Sub
 
         Protected Overrides Sub OnDoubleClick(ByVal e As EventArgs)
             MyBase.OnDoubleClick(e)

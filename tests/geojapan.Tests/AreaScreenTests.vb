@@ -5,7 +5,7 @@ Public Class AreaScreenTests
         Dim w As Frmgeojapan = Harness.Forms.Frmgeojapan
         w.Show()
         Harness.MouseMove(w.keng2)
-        Harness.Modal(Sub() Harness.Click(w.kencg(2)), Sub() act(Harness.Forms.FrmPref))
+        Harness.Modal(Sub() Harness.Click(w.kencg(2)), act)
     End Sub
 
     <Fact>
@@ -35,15 +35,252 @@ Public Class AreaScreenTests
                             p.ENDD.PerformClick()
                         End Sub)
             Dim w As Frmgeojapan = Harness.Forms.Frmgeojapan
-            Harness.Modal(Sub() Harness.Click(w.kencg(1)),
-                          Sub()
-                              Dim p As FrmPref = Harness.Forms.FrmPref
+            Harness.Modal(Of FrmPref)(Sub() Harness.Click(w.kencg(1)),
+                          Sub(p)
                               Assert.Equal("広島", p.Text)
                               Assert.Equal("島", p.mesb(1).Text)
                               Assert.False(p.marub(2).Visible)
                               Assert.Equal(2, p.glist.Items.Count)
                               p.ENDD.PerformClick()
                           End Sub)
+        End Using
+    End Sub
+
+    ''' <summary>Works the chooser that the next step opens: picks each file in turn, then OK or ｷｬﾝｾﾙ.</summary>
+    Private Shared Sub Choose(ByVal ok As Boolean, ByVal check As Action(Of FrmFLDIR), ParamArray files As String())
+        Harness.Later(Of FrmFLDIR)(Sub(d)
+                          For Each f As String In files
+                              d.File1.SelectedItem = f
+                          Next
+                          check(d)
+                          If ok Then d.COMMAND1.PerformClick() Else d.Command2.PerformClick()
+                      End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RegionLabelAndOriginalMapOpenTheirOwnFolders()
+        Using h As New Harness()
+            h.Area("中国地方", "10,20,0,吉備,a.jpg,")
+            h.Area("map3", "30,40,0,庭,b.jpg,")
+            Dim w As Frmgeojapan = Harness.Forms.Frmgeojapan
+            w.Show()
+            Harness.Modal(Of FrmPref)(Sub() Harness.Click(w.op5),
+                          Sub(p)
+                              Assert.Equal({"中国地方", "中国地方", "吉備"}, {p.Text, p.cmt.Text, p.mesb(1).Text})
+                              p.ENDD.PerformClick()
+                          End Sub)
+            Harness.Modal(Of FrmPref)(Sub() w.ComboBox1.SelectedIndex = 2,
+                          Sub(p)
+                              Assert.Equal({"map3", "マップ3", "庭"}, {p.Text, p.cmt.Text, p.mesb(1).Text})
+                              p.ENDD.PerformClick()
+                          End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RegisteringAPictureRefusesTheMapAndKnownFilesThenPlacesAndSavesThePoint()
+        Using h As New Harness()
+            h.Area("岡山", "100,200,0,城,old.jpg,天守")
+            h.Pic("predata\岡山\old.jpg", 20, 20)
+            h.Pic("predata\岡山\castle.jpg", 400, 200)
+            OpenOkayama(Sub(p)
+                            Choose(False, Sub(d) Assert.True(d.COMMAND1.Enabled), "castle.jpg")
+                            p.pfail.PerformClick()
+                            Assert.Equal(1, SHOKI.MSU)
+                            Assert.Equal(2, h.Rows("岡山").Length)
+
+                            Choose(True, Sub(d)
+                                             Assert.Equal({"castle.jpg", "kmap.png", "old.jpg"}, d.File1.Items.Cast(Of String)())
+                                             d.File1.SelectedItem = "kmap.png"
+                                             Assert.Equal("これは登録できません", d.Label3.Text)
+                                             Assert.False(d.COMMAND1.Enabled)
+                                             d.File1.SelectedItem = "old.jpg"
+                                             Assert.Equal("登録済み", d.Label3.Text)
+                                             Assert.False(d.COMMAND1.Enabled)
+                                             d.File1.SelectedItem = "castle.jpg"
+                                             Assert.Equal("登録できます", d.Label3.Text)
+                                             Assert.Equal(New Size(130, 65), d.Image1.Size)
+                                         End Sub)
+                            p.pfail.PerformClick()
+                            Assert.Equal("360,270,0,castle,castle.jpg,説明文の入力、訂正。　ここをクリック。", h.Rows("岡山")(2))
+                            Assert.True(p.Command1.Visible)
+                            Harness.MouseDown(p.mmap, MouseButtons.Left, 100, 76)
+                            Assert.Contains("(100,100)", p.cmt.Text)
+                            p.Command1.PerformClick()
+                            Assert.Equal("100,100,0,castle,castle.jpg,説明文の入力、訂正。　ここをクリック。", h.Rows("岡山")(2))
+                            Assert.Equal(New Point(95, 95), p.marub(2).Location)
+                            Assert.Equal({"地点名", "城", "castle"}, p.glist.Items.Cast(Of String)())
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APointsPictureIsFittedAndAMissingOneShowsWhite()
+        Using h As New Harness()
+            h.Area("岡山", "100,200,0,城,castle.jpg,天守", "300,150,0,橋,gone.jpg,")
+            h.Pic("predata\岡山\castle.jpg", 1440, 900)
+            OpenOkayama(Sub(p)
+                            Harness.MouseDown(p.marub(1), MouseButtons.Left)
+                            Assert.Equal(New Size(720, 450), p.Image1.Size)
+                            Assert.True(p.Image1.Visible)
+                            Assert.Equal({"岡山 > 城", "天守"}, {p.Text, p.Text1.Text})
+                            p.maph.PerformClick()
+                            Harness.AnswerMessage()
+                            p.glist.SelectedIndex = 2
+                            Assert.Equal({"フォルダ(岡山)に画像データがありません"}, Harness.Messages)
+                            Assert.Equal(New Size(300, 200), p.Image1.Image.Size)
+                            p.maph.PerformClick()
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZoomStepsRestoreAndStopPast3000()
+        Using h As New Harness()
+            h.Area("岡山", "100,200,0,城,castle.jpg,天守")
+            h.Pic("predata\岡山\castle.jpg", 1440, 900)
+            OpenOkayama(Sub(p)
+                            Harness.MouseDown(p.mesb(1), MouseButtons.Left)
+                            p.kaku.PerformClick()
+                            Assert.Equal(New Size(1008, 630), p.Image1.Size)
+                            Assert.True(p.HScroll1.Visible)
+                            p.syuku.PerformClick()
+                            Assert.Equal(New Size(720, 450), p.Image1.Size)
+                            p.kaku.PerformClick()
+                            p.moto.PerformClick()
+                            Assert.Equal(New Size(720, 450), p.Image1.Size)
+                            p.mkaku.PerformClick()
+                            Assert.Equal(3024, p.Image1.Width)
+                            Assert.Equal(Color.Silver, p.kaku.ForeColor)
+                            p.maph.PerformClick()
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnEditedDescriptionIsSavedAndAHalfWidthCommaIsWarned()
+        Using h As New Harness()
+            h.Area("岡山", "100,200,0,城,castle.jpg,天守")
+            h.Pic("predata\岡山\castle.jpg", 40, 30)
+            OpenOkayama(Sub(p)
+                            Harness.MouseDown(p.marub(1), MouseButtons.Left)
+                            Harness.MouseDown(p.Text1, MouseButtons.Left)
+                            Assert.True(p.Command1.Visible)
+                            p.Text1.Text = "白い城"
+                            p.Command1.PerformClick()
+                            Assert.Equal("100,200,0,城,castle.jpg,白い城", h.Rows("岡山")(1))
+                            Harness.AnswerMessage()
+                            p.Text1.Text = "白,黒"
+                            Assert.Equal({"半角の「，」は使えません"}, Harness.Messages)
+                            p.maph.PerformClick()
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOnThePictureReturnsToTheMap()
+        Using h As New Harness()
+            h.Area("岡山", "100,200,0,城,castle.jpg,天守")
+            h.Pic("predata\岡山\castle.jpg", 40, 30)
+            OpenOkayama(Sub(p)
+                            Harness.MouseDown(p.marub(1), MouseButtons.Left)
+                            Harness.DoubleClick(p.Image1)
+                            Assert.False(p.Image1.Visible)
+                            Assert.True(p.marub(1).Visible)
+                            Assert.Equal("岡山", p.Text)
+                            Assert.StartsWith("岡山県", p.cmt.Text)
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PointsHideAndShowAndAHoveredCaptionTurnsYellow()
+        Using h As New Harness()
+            h.Area("岡山", "100,200,0,城,castle.jpg,", "300,150,1,橋,bridge.png,")
+            OpenOkayama(Sub(p)
+                            Harness.MouseMove(p.mesb(2))
+                            Assert.Equal({Color.Pink, Color.Yellow}, {p.mesb(1).BackColor, p.mesb(2).BackColor})
+                            Harness.MouseMove(p.marub(1))
+                            Assert.Equal({Color.Yellow, Color.Pink}, {p.mesb(1).BackColor, p.mesb(2).BackColor})
+                            p.Command4.PerformClick()
+                            Assert.Equal("●表示", p.Command4.Text)
+                            Assert.False(p.marub(1).Visible Or p.mesb(2).Visible)
+                            p.Command4.PerformClick()
+                            Assert.Equal("●消す", p.Command4.Text)
+                            Assert.True(p.marub(1).Visible And p.mesb(2).Visible)
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnotherPictureStepsThroughItsFolderAndBack()
+        Using h As New Harness()
+            h.Area("岡山", "100,200,0,城,a.jpg,天守")
+            For Each f As String In {"a.jpg", "b.jpg", "c.png"}
+                h.Pic("predata\岡山\" & f, 40, 30)
+            Next
+            OpenOkayama(Sub(p)
+                            Harness.MouseDown(p.marub(1), MouseButtons.Right)
+                            Choose(True, Sub(d) Assert.Equal("表示できます", d.Label3.Text), "b.jpg")
+                            p.nextp.PerformClick()
+                            Assert.True(p.pgo.Visible And p.mback.Visible)
+                            Dim seen As New List(Of String)
+                            For i As Integer = 1 To 4
+                                p.pgo.PerformClick()
+                                seen.Add(p.Text1.Text)
+                            Next
+                            Assert.Equal({"1/3", "2/3", "3/3", "1/3"}, seen.Select(Function(t) t.Substring(t.Length - 3)))
+                            Assert.Matches("^[abc]    1/3$", seen(0))
+                            Assert.Equal(3, seen.Take(3).Distinct().Count())
+                            p.pback.PerformClick()
+                            Assert.Equal(seen(2), p.Text1.Text)
+                            p.mback.PerformClick()
+                            Assert.Equal({"岡山 > 城", "天守"}, {p.Text, p.Text1.Text})
+                            p.maph.PerformClick()
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpFollowsTheViewAndTheCapitalLineComesBack()
+        Using h As New Harness()
+            h.Area("岡山", "100,200,0,城,a.jpg,天守")
+            h.Pic("predata\岡山\a.jpg", 40, 30)
+            OpenOkayama(Sub(p)
+                            Dim hover = Sub() GetType(ToolStripItem).GetMethod("OnMouseMove", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.ヘルプToolStripMenuItem, {New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0)})
+                            hover()
+                            Assert.StartsWith("・画面をＷクリック→日本地図に戻る", p.cmt.Text)
+                            Harness.MouseDown(p.marub(1), MouseButtons.Left)
+                            hover()
+                            Assert.StartsWith("・画像をＷクリック→岡山の地図に戻る", p.cmt.Text)
+                            Harness.MouseMove(p.cmt)
+                            Assert.StartsWith("岡山県", p.cmt.Text)
+                            p.maph.PerformClick()
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingDuringAPlacementSavesThePoint()
+        Using h As New Harness()
+            h.Area("岡山")
+            h.Pic("predata\岡山\castle.jpg", 40, 30)
+            OpenOkayama(Sub(p)
+                            Choose(True, Sub(d) Return, "castle.jpg")
+                            p.pfail.PerformClick()
+                            Harness.MouseDown(p.mmap, MouseButtons.Left, 200, 100)
+                            p.Close()
+                        End Sub)
+            Assert.False(Harness.Forms.FrmPref.Visible)
+            Assert.StartsWith("200,124,0,castle,castle.jpg,", h.Rows("岡山")(1))
         End Using
     End Sub
 

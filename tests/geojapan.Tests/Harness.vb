@@ -23,6 +23,11 @@ Public Class Harness
         End Get
     End Property
 
+    Shared Sub New()
+        ' An exception in a handler run by a message loop is kept for the test, not shown.
+        AddHandler Application.ThreadException, Sub(s, e) If failure Is Nothing Then failure = e.Exception
+    End Sub
+
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(Root, "predata"))
         ChDir(Root)
@@ -58,17 +63,19 @@ Public Class Harness
         Return File.ReadAllLines(Data(name), Text.Encoding.Default)
     End Function
 
-    ''' <summary>Runs act once the message loop of the modal form about to open is idle.</summary>
-    Public Shared Sub Later(ByVal act As Action)
+    ''' <summary>Runs act on the modal form that the next step opens, once its loop is idle.</summary>
+    Public Shared Sub Later(Of T As Form)(ByVal act As Action(Of T), Optional ByVal typeName As String = Nothing)
         Dim h As EventHandler = Nothing
         h = Sub(s, e)
+                Dim f As T = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.Visible AndAlso (typeName Is Nothing OrElse x.GetType().Name = typeName))
+                If f Is Nothing Then Exit Sub
                 RemoveHandler Application.Idle, h
                 Try
-                    act()
+                    act(f)
                 Catch ex As Exception
                     If failure Is Nothing Then failure = ex
-                    For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToArray()
-                        f.Close()
+                    For Each open As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToArray()
+                        open.Close()
                     Next
                 End Try
             End Sub
@@ -77,25 +84,19 @@ Public Class Harness
 
     ''' <summary>Closes the message box that the next step opens, keeping its text.</summary>
     Public Shared Sub AnswerMessage()
-        Later(Sub()
-                  For Each f As Form In Application.OpenForms
-                      Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                      If text IsNot Nothing Then
-                          Messages.Add(CStr(text.GetValue(f)))
-                          f.Close()
-                          Exit Sub
-                      End If
-                  Next
-              End Sub)
+        Later(Of Form)(Sub(f)
+                           Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                           f.Close()
+                       End Sub, "MessageBoxForm")
     End Sub
 
     ''' <summary>Opens the modal form with show and runs act inside it; act closes it.</summary>
-    Public Shared Sub Modal(ByVal show As Action, ByVal act As Action)
+    Public Shared Sub Modal(Of T As Form)(ByVal show As Action, ByVal act As Action(Of T))
         Later(act)
         show()
         Dim ex As Exception = failure
         failure = Nothing
-        If ex IsNot Nothing Then Throw New Exception(ex.Message, ex)
+        If ex IsNot Nothing Then Throw New Exception(ex.ToString(), ex)
     End Sub
 
     Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)

@@ -3,9 +3,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub StartOpensTheWindowCentredWithEveryHighlightHidden()
         Using New Harness()
-            Harness.Modal(AddressOf Frmgeojapan.Main,
-                Sub()
-                    Dim w As Frmgeojapan = Harness.Forms.Frmgeojapan
+            Harness.Modal(Of Frmgeojapan)(AddressOf Frmgeojapan.Main,
+                Sub(w)
                     Assert.True(w.Visible)
                     Assert.Equal((Screen.PrimaryScreen.Bounds.Width - w.Width) \ 2, w.Left)
                     Assert.Equal((Screen.PrimaryScreen.Bounds.Height - w.Height) \ 2, w.Top)

@@ -408,7 +408,6 @@ eeeee:
 
     End Sub
     Public Sub pfail_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles pfail.Click
-        Dim gco As System.Drawing.Graphics = Me.mmap.CreateGraphics
         Dim I As Short
         Dim GX, GY As Single
         Dim nax, nay As Short
@@ -539,6 +538,15 @@ eeeee:
 
         Next
         FileClose(1)
+        IDOU()
+    End Sub
+
+    ''' <summary>
+    ''' The placement mode: a click on the map moves point CHG and データ保存 saves it.
+    ''' </summary>
+    Private Sub IDOU()
+        Dim gco As System.Drawing.Graphics = Me.mmap.CreateGraphics
+        Dim I As Short
         ' From here until FF is reset, a double-click or a click on maph does not restore the map.
         SHOKI.FF = 1
         pfail.Enabled = False

@@ -162,7 +162,6 @@ Partial Class FrmPref
             BNNAME = A(I, 4)
             MARKSET()
         Next
-        MARKSHOW()
     End Sub
 
     Private Sub FrmPref_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
@@ -185,6 +184,7 @@ Partial Class FrmPref
         mmap.Image = LoadPicture(CurDir() & "\predata\" & KENNAME & "\kmap.png")
 
         MARKALL()
+        MARKSHOW()
         glist.Items.Clear()
         For I = 0 To MSU
             glist.Items.Add(A(I, 4))
@@ -197,6 +197,48 @@ Partial Class FrmPref
         Command1.Visible = False
         nmchg.Visible = False
         maph_Click(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' The task chosen in the list that a right click on point CHG opens.
+    ''' </summary>
+    Private Sub List1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles List1.SelectedIndexChanged
+        Dim I, J As Short
+        Select Case List1.SelectedIndex
+            Case 0 '地点移動
+                IDOU()
+            Case 1 '地点削除
+                For I = CHG To MSU - 1
+                    For J = 1 To 6
+                        A(I, J) = A(I + 1, J)
+                    Next
+                Next
+                MSU = MSU - 1
+                MARKALL()
+                Command1_Click(Nothing, Nothing)
+                Me.Text = KENNAME
+            Case 2 '最背面へ　地図よりは前
+                Controls.SetChildIndex(marub(CHG), Controls.GetChildIndex(mmap) - 1)
+                Controls.SetChildIndex(mesb(CHG), Controls.GetChildIndex(mmap) - 1)
+                Command4.Visible = True
+            Case 3 '地点名変更
+                nmchg.Text = A(CHG, 4)
+                nmchg.Left = mesb(CHG).Left
+                nmchg.Top = mesb(CHG).Top
+                nmchg.Visible = True
+                nmchg.BringToFront()
+                Command1.Left = 5
+                Command1.Top = 25
+                Command1.Visible = True
+                Command1.BringToFront()
+            Case 4 'マーク変更
+                If Val(A(CHG, 3)) = 0 Then A(CHG, 3) = "1" Else A(CHG, 3) = "0"
+                FF = 1
+                Command1_Click(Nothing, Nothing)
+        End Select
+        List1.Visible = False
+        ' The same task can be chosen again the next time.
+        List1.SelectedIndex = -1
     End Sub
 
     Private Sub kaku_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kaku.Click

@@ -284,4 +284,43 @@ Public Class AreaScreenTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AVideoPlaysPausesStopsThroughTheDeviceAndIsRefusedForRegistering()
+        Using h As New Harness()
+            h.Area("岡山")
+            IO.File.WriteAllBytes(IO.Path.Combine(h.Root, "predata", "岡山", "movie.avi"), {0, 1, 2})
+            OpenOkayama(Sub(p)
+                            Choose(False, Sub(d)
+                                              d.File1.Pattern = "*.avi"
+                                              d.File1.SelectedItem = "movie.avi"
+                                              Assert.Equal("これは登録できません", d.Label3.Text)
+                                              Assert.False(d.COMMAND1.Enabled)
+                                          End Sub)
+                            p.pfail.PerformClick()
+                            Assert.Equal(0, SHOKI.MSU)
+
+                            Choose(True, Sub(d)
+                                             d.RadioButton2.Checked = True
+                                             d.File1.SelectedItem = "movie.avi"
+                                             Assert.Equal("動画を再生します", d.Label3.Text)
+                                         End Sub)
+                            p.nextp.PerformClick()
+                            Assert.Equal("動画の再生", p.Text1.Text)
+                            Assert.True(p.vpause.Visible And p.vstop.Visible And Not p.vgo.Visible)
+                            Assert.Equal(1, SHOKI.PHVD)
+                            p.vpause.PerformClick()
+                            Assert.Equal(1, SHOKI.VDOSA)
+                            p.vgo.PerformClick()
+                            Assert.True(p.vpause.Visible)
+                            p.vstop.PerformClick()
+                            Assert.Equal(0, SHOKI.VDOSA)
+                            p.vgo.PerformClick()
+                            Assert.True(p.vpause.Visible And p.vstop.Visible)
+                            p.maph.PerformClick()
+                            Assert.Equal(0, SHOKI.PHVD)
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
 End Class

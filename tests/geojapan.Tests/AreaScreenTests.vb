@@ -146,6 +146,13 @@ Public Class AreaScreenTests
                             p.kaku.PerformClick()
                             Assert.Equal(New Size(1008, 630), p.Image1.Size)
                             Assert.True(p.HScroll1.Visible)
+                            Harness.MouseDown(p.Image1, MouseButtons.Left, 100, 100)
+                            Harness.MouseMove(p.Image1, 60, 100)
+                            Assert.Equal(-184, p.Image1.Left)
+                            Assert.Equal(184, p.HScroll1.Value)
+                            p.HScroll1.Value = 100
+                            GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.HScroll1, {New ScrollEventArgs(ScrollEventType.ThumbTrack, 100)})
+                            Assert.Equal(-101, p.Image1.Left)
                             p.syuku.PerformClick()
                             Assert.Equal(New Size(720, 450), p.Image1.Size)
                             p.kaku.PerformClick()
@@ -318,6 +325,33 @@ Public Class AreaScreenTests
                             Assert.True(p.vpause.Visible And p.vstop.Visible)
                             p.maph.PerformClick()
                             Assert.Equal(0, SHOKI.PHVD)
+                            p.ENDD.PerformClick()
+                        End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheChooserEntersAFolderListsItsPicturesAndWarnsOfADriveThatCantBeRead()
+        Using h As New Harness()
+            h.Area("岡山")
+            h.Pic("predata\岡山\旅\PHOTO.JPG", 40, 30)
+            h.Pic("predata\岡山\旅\note.txt.png", 40, 30)
+            IO.File.WriteAllText(IO.Path.Combine(h.Root, "predata", "岡山", "旅", "note.txt"), "")
+            OpenOkayama(Sub(p)
+                            Harness.Later(Of FrmFLDIR)(Sub(d)
+                                                           d.Dir1.SelectedIndex = d.Dir1.Items.Count - 1
+                                                           Assert.EndsWith("旅", CStr(d.Dir1.SelectedItem))
+                                                           Harness.DoubleClick(d.Dir1)
+                                                           Assert.EndsWith("旅", d.Text1.Text)
+                                                           Assert.Equal({"note.txt.png", "PHOTO.JPG"}, d.File1.Items.Cast(Of String)())
+                                                           d.Drive1.Items.Add(IO.Path.Combine(h.Root, "no disk"))
+                                                           Harness.AnswerMessage()
+                                                           d.Drive1.SelectedIndex = d.Drive1.Items.Count - 1
+                                                           Assert.Equal({"ディスクを入れて下さい。"}, Harness.Messages)
+                                                           Assert.EndsWith("旅", d.Dir1.Path)
+                                                           d.Command2.PerformClick()
+                                                       End Sub)
+                            p.nextp.PerformClick()
                             p.ENDD.PerformClick()
                         End Sub)
         End Using

@@ -115,8 +115,8 @@ Public Class Harness
         Raise(c, "OnMouseDown", New MouseEventArgs(button, 1, x, y, 0))
     End Sub
 
-    Public Shared Sub MouseMove(ByVal c As Control)
-        Raise(c, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
+    Public Shared Sub MouseMove(ByVal c As Control, Optional ByVal x As Integer = 1, Optional ByVal y As Integer = 1)
+        Raise(c, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, x, y, 0))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -195,7 +195,8 @@ L0:
             'fllist.Length はゼロ基
             Dim fll As Short
             For fll = 0 To SHOKI.FLSU
-                ' The paths carry the separator this code works with, "\", where the system joins with another.
+                ' Where the system joins paths with another separator, they get the "\" this code
+                ' works with.
                 fllist(fll) = Replace(fllist(fll), System.IO.Path.DirectorySeparatorChar, "\")
                 ' This check is case-sensitive, unlike the extension checks.
                 If Microsoft.VisualBasic.Right(fllist(fll), 8) <> "kmap.png" Then

@@ -365,7 +365,6 @@ Partial Class FrmPref
     Private Sub FrmPref_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         Dim I As Short
-        Dim J As Short
         ' A visible Command1 means an edit is pending, so it is saved the same way as the Command1
         ' click.
         If Command1.Visible Then
@@ -381,22 +380,7 @@ Partial Class FrmPref
             If FF = 1 Then
                 A(CHG, 1) = CStr(AX)
                 A(CHG, 2) = CStr(AY)
-                mesb(CHG).AutoSize = True
-                mesb(CHG).Text = BNNAME
-                J = CShort(mesb(CHG).Width)
-                mesb(CHG).AutoSize = False
-                mesb(CHG).Height = 13
-                mesb(CHG).Width = J
-                marub(CHG).Left = AX - 5
-                marub(CHG).Top = AY - 5
-                If Val(A(CHG, 3)) = 0 Then
-                    mesb(CHG).Left = AX + 5
-                    mesb(CHG).Top = AY - 15
-                Else
-                    mesb(CHG).Left = AX + 7
-                    mesb(CHG).Top = AY - 7
-
-                End If
+                MARKSET()
                 cmt.Text = JNAME
 
             Else
@@ -435,15 +419,7 @@ Partial Class FrmPref
             Next
             FileClose(1)
 
-            For I = 1 To MSU
-                If Val(A(I, 3)) = 0 Then
-                    marub(I).Image = LoadPicture(CurDir() & "\predata\red.png")
-                Else
-                    marub(I).Image = LoadPicture(CurDir() & "\predata\arrow.png")
-                End If
-                marub(I).Visible = True
-                mesb(I).Visible = True
-            Next
+            MARKSHOW()
 
 
             Command1.Visible = False

@@ -14,9 +14,12 @@ Module UpgradeSupport
 	''' Loads a picture from a path written with "\" as the code writes them. GDI+ under Mono
 	''' takes only the system's own separator, so the path is given that one first; on Windows
 	''' nothing changes.
+	''' A copy in memory is handed out: Mono draws a JPEG straight from FromFile as a blank box.
 	''' </summary>
 	Public Function LoadPicture(ByVal FileName As String) As System.Drawing.Image
-		Return System.Drawing.Image.FromFile(Replace(FileName, "\", System.IO.Path.DirectorySeparatorChar))
+		Using picture As System.Drawing.Image = System.Drawing.Image.FromFile(Replace(FileName, "\", System.IO.Path.DirectorySeparatorChar))
+			Return New System.Drawing.Bitmap(picture)
+		End Using
 	End Function
 
 	''' <summary>

@@ -89,7 +89,7 @@ L0:
         h = Image1.Height
         Image1.SizeMode = PictureBoxSizeMode.StretchImage
 
-        ' Large images fit the 130x100 box by the longer side, e.g. 400x200 gives waritai 3.08 and
+        ' Large images fit the 130x100 box by the larger ratio, e.g. 400x200 gives waritai 3.08 and
         ' a 130x65 preview.
         If w > 168 Or h > 100 Then
 			Dim waritai As Single
@@ -97,7 +97,7 @@ L0:
             waritai = w / 130
             wariw = h / 100
             'w＞h    1.3:1
-            If w > h Then
+            If waritai > wariw Then
                 Image1.Width = 130
                 Image1.Height = h / waritai
             Else

@@ -179,7 +179,7 @@ Partial Friend Class FrmPref
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             GX = (nax / 720)
             GY = (nay / 540)
-            If nax > nay Then
+            If GX > GY Then
                 Image1.Width = 720
                 Image1.Height = CInt(nay / GX)
             Else
@@ -287,7 +287,7 @@ eeeee:
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             GX = (nax / 720)
             GY = (nay / 540)
-            If nax > nay Then
+            If GX > GY Then
                 Image1.Width = 720
                 Image1.Height = CInt(nay / GX)
             Else
@@ -450,7 +450,8 @@ eeeee:
         f = VB.Right(Trim(SHOKI.PFLNAME), 4)
         g = VB.Right(Trim(SHOKI.PFLNAME), 5)
         If VB.Left(f, 1) <> "." And VB.Left(g, 1) <> "." Then
-
+            ENDD.Enabled = True
+            pfail.Enabled = True
             Exit Sub
         End If
 
@@ -476,7 +477,7 @@ eeeee:
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             GX = (nax / 720)
             GY = (nay / 540)
-            If nax > nay Then
+            If GX > GY Then
                 Image1.Width = 720
                 Image1.Height = CInt(nay / GX)
             Else

@@ -210,7 +210,7 @@ Partial Friend Class FrmPref
                 Image1.SizeMode = PictureBoxSizeMode.StretchImage
                 zx = ax / 720
                 zy = ay / 540
-                If ax > ay Then
+                If zx > zy Then
                     Image1.Width = 720
                     Image1.Height = CInt(ay / zx)
                 Else
@@ -279,7 +279,7 @@ Partial Friend Class FrmPref
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             zx = ax / 720
             zy = ay / 540
-            If ax > ay Then
+            If zx > zy Then
                 Image1.Width = 720
                 Image1.Height = CInt(ay / zx)
             Else
@@ -443,7 +443,7 @@ Partial Friend Class FrmPref
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             zx = ax / 720
             zy = ay / 540
-            If ax > ay Then
+            If zx > zy Then
                 Image1.Width = 720
                 Image1.Height = CInt(ay / zx)
             Else
@@ -521,7 +521,7 @@ Partial Friend Class FrmPref
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             zx = ax / 720
             zy = ay / 540
-            If ax > ay Then
+            If zx > zy Then
                 Image1.Width = 720
                 Image1.Height = CInt(ay / zx)
             Else
@@ -609,7 +609,7 @@ Partial Friend Class FrmPref
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
             zx = ax / 720
             zy = ay / 540
-            If ax > ay Then
+            If zx > zy Then
                 Image1.Width = 720
                 Image1.Height = CInt(ay / zx)
             Else

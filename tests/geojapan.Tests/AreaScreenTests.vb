@@ -110,6 +110,16 @@ Public Class AreaScreenTests
                             Assert.Equal("100,100,0,castle,castle.jpg,説明文の入力、訂正。　ここをクリック。", h.Rows("岡山")(2))
                             Assert.Equal(New Point(95, 95), p.marub(2).Location)
                             Assert.Equal({"地点名", "城", "castle"}, p.glist.Items.Cast(Of String)())
+
+                            h.Pic("predata\岡山\hill.png", 800, 700)
+                            h.Pic("predata\岡山\photobmp", 40, 30)
+                            Choose(True, Sub(d) Return, "hill.png")
+                            p.pfail.PerformClick()
+                            Assert.Equal(New Size(617, 540), p.Image1.Size)
+                            p.Command1.PerformClick()
+                            Choose(True, Sub(d) Return, "photobmp")
+                            p.pfail.PerformClick()
+                            Assert.True(p.pfail.Enabled And p.ENDD.Enabled)
                             p.ENDD.PerformClick()
                         End Sub)
         End Using
@@ -118,13 +128,16 @@ Public Class AreaScreenTests
     <Fact>
     Public Sub APointsPictureIsFittedAndAMissingOneShowsWhite()
         Using h As New Harness()
-            h.Area("岡山", "100,200,0,城,castle.jpg,天守", "300,150,0,橋,gone.jpg,")
+            h.Area("岡山", "100,200,0,城,castle.jpg,天守", "300,150,0,橋,gone.jpg,", "500,100,0,丘,hill.png,")
             h.Pic("predata\岡山\castle.jpg", 1440, 900)
+            h.Pic("predata\岡山\hill.png", 800, 700)
             OpenOkayama(Sub(p)
                             Harness.MouseDown(p.marub(1), MouseButtons.Left)
                             Assert.Equal(New Size(720, 450), p.Image1.Size)
                             Assert.True(p.Image1.Visible)
                             Assert.Equal({"岡山 > 城", "天守"}, {p.Text, p.Text1.Text})
+                            Harness.MouseDown(p.marub(3), MouseButtons.Left)
+                            Assert.Equal(New Size(617, 540), p.Image1.Size)
                             p.maph.PerformClick()
                             Harness.AnswerMessage()
                             p.glist.SelectedIndex = 2
@@ -232,10 +245,12 @@ Public Class AreaScreenTests
             For Each f As String In {"a.jpg", "b.jpg", "c.png"}
                 h.Pic("predata\岡山\" & f, 40, 30)
             Next
+            h.Pic("predata\岡山\b.jpg", 800, 700)
             OpenOkayama(Sub(p)
                             Harness.MouseDown(p.marub(1), MouseButtons.Right)
                             Choose(True, Sub(d) Assert.Equal("表示できます", d.Label3.Text), "b.jpg")
                             p.nextp.PerformClick()
+                            Assert.Equal(New Size(617, 540), p.Image1.Size)
                             Assert.True(p.pgo.Visible And p.mback.Visible)
                             Dim seen As New List(Of String)
                             For i As Integer = 1 To 4

@@ -250,8 +250,10 @@ Partial Friend Class FrmPref
         Me.Cursor = Cursors.Arrow
         Exit Sub
 eeeee:
-        ' If white.png loads, the code that follows sizes the frame from it.
-        ShowPicture(Image1, CurDir() & "\predata\white.png")
+        ' If white.png loads, the code that follows sizes the frame from it, and the zoom steps
+        ' reload it through PFLNAME.
+        SHOKI.PFLNAME = CurDir() & "\predata\white.png"
+        ShowPicture(Image1, SHOKI.PFLNAME)
         MessageBox.Show("フォルダ(" & SHOKI.KENNAME & ")に画像データがありません", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
         Resume Next
 
@@ -352,7 +354,8 @@ eeeee:
         Me.Cursor = Cursors.Arrow
         Exit Sub
 eeeee:
-        ShowPicture(Image1, CurDir() & "\predata\white.png")
+        SHOKI.PFLNAME = CurDir() & "\predata\white.png"
+        ShowPicture(Image1, SHOKI.PFLNAME)
         MessageBox.Show("フォルダ(" & SHOKI.KENNAME & ")に画像データがありません", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
         Resume Next
     End Sub

@@ -265,6 +265,8 @@ Partial Friend Class FrmPref
     Private Sub mback_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mback.Click
         Dim zx, zy As Single
         Dim ax, ay As Short
+        ' A point whose picture is missing shows white.png and the message, as in the list.
+        On Error GoTo NDTA
         mback.Visible = False
         SHOKI.BNNAME = SHOKI.A(SHOKI.CHG, 4)
         '元の画像を表示 コピー
@@ -308,6 +310,13 @@ Partial Friend Class FrmPref
         SHOKI.HJNAME = SHOKI.PFLNAME
         SHOKI.PMT = 0
         cmt.Focus()
+        Exit Sub
+
+NDTA:
+        SHOKI.PFLNAME = CurDir() & "\predata\white.png"
+        ShowPicture(Image1, SHOKI.PFLNAME)
+        MessageBox.Show("フォルダ(" & SHOKI.KENNAME & ")に画像データがありません", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+        Resume Next
     End Sub
 	
     Private Sub moto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles moto.Click
@@ -669,7 +678,8 @@ Partial Friend Class FrmPref
         Exit Sub
 
 NDTA:
-        ShowPicture(Image1, CurDir() & "\predata\white.png")
+        SHOKI.PFLNAME = CurDir() & "\predata\white.png"
+        ShowPicture(Image1, SHOKI.PFLNAME)
         MessageBox.Show("フォルダ(" & SHOKI.KENNAME & ")に画像データがありません", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         Resume Next
     End Sub

@@ -47,6 +47,7 @@ L0:
             Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
+        Try
 		
 		COMMAND1.Enabled = False
 
@@ -57,7 +58,7 @@ L0:
         SHOKI.PFLNAME = Trim(Text1.Text)
         SHOKI.PHVD = 0
         '動画
-        If LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "wmv" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "mpg" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "avi" Then
+        If LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "wmv" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "mpg" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 3)) = "avi" Or LCase(Microsoft.VisualBasic.Right(SHOKI.PFLNAME, 4)) = "mpeg" Then
             Image1.SizeMode = PictureBoxSizeMode.AutoSize
             ShowPicture(Image1, CurDir() & "\predata\doga.png")
             Image1.SizeMode = PictureBoxSizeMode.StretchImage
@@ -207,7 +208,7 @@ L0:
                             j = i - 1
                         End If
                     Next
-                    If j = Len(File1.Path) Then
+                    If j = Len(File1.Path.TrimEnd("\"c)) Then
                         If LCase(Microsoft.VisualBasic.Right(fllist(fll), 3)) = "jpg" Or LCase(Microsoft.VisualBasic.Right(fllist(fll), 4)) = "jpeg" Or LCase(Microsoft.VisualBasic.Right(fllist(fll), 3)) = "gif" Or LCase(Microsoft.VisualBasic.Right(fllist(fll), 3)) = "png" Or LCase(Microsoft.VisualBasic.Right(fllist(fll), 3)) = "bmp" Then
                             ' SHOKI.fl is filled from index 1, and FN ends as the count of images
                             ' kept.
@@ -227,7 +228,10 @@ L0:
             COMMAND1.Enabled = True
         End If
 
-        Me.Cursor = Cursors.Arrow
+        Finally
+            ' The cursor goes back even when the load fails, so the guard above does not stay shut.
+            Me.Cursor = Cursors.Arrow
+        End Try
     End Sub
 	
 	Private Sub FrmFLDIR_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -320,6 +320,7 @@ Public Class AreaScreenTests
         Using h As New Harness()
             h.Area("岡山")
             IO.File.WriteAllBytes(IO.Path.Combine(h.Root, "predata", "岡山", "movie.avi"), {0, 1, 2})
+            IO.File.WriteAllBytes(IO.Path.Combine(h.Root, "predata", "岡山", "clip.mpeg"), {0, 1, 2})
             OpenOkayama(Sub(p)
                             Choose(False, Sub(d)
                                               d.File1.Pattern = "*.avi"
@@ -332,6 +333,8 @@ Public Class AreaScreenTests
 
                             Choose(True, Sub(d)
                                              d.RadioButton2.Checked = True
+                                             d.File1.SelectedItem = "clip.mpeg"
+                                             Assert.Equal("動画を再生します", d.Label3.Text)
                                              d.File1.SelectedItem = "movie.avi"
                                              Assert.Equal("動画を再生します", d.Label3.Text)
                                          End Sub)
@@ -361,13 +364,17 @@ Public Class AreaScreenTests
             h.Pic("predata\岡山\旅\PHOTO.JPG", 40, 30)
             h.Pic("predata\岡山\旅\note.txt.png", 40, 30)
             IO.File.WriteAllText(IO.Path.Combine(h.Root, "predata", "岡山", "旅", "note.txt"), "")
+            IO.File.WriteAllText(IO.Path.Combine(h.Root, "predata", "岡山", "旅", "broken.gif"), "")
             OpenOkayama(Sub(p)
                             Harness.Later(Of FrmFLDIR)(Sub(d)
                                                            d.Dir1.SelectedIndex = d.Dir1.Items.Count - 1
                                                            Assert.EndsWith("旅", CStr(d.Dir1.SelectedItem))
                                                            Harness.DoubleClick(d.Dir1)
                                                            Assert.EndsWith("旅", d.Text1.Text)
-                                                           Assert.Equal({"note.txt.png", "PHOTO.JPG"}, d.File1.Items.Cast(Of String)())
+                                                           Assert.Equal({"broken.gif", "note.txt.png", "PHOTO.JPG"}, d.File1.Items.Cast(Of String)())
+                                                           Assert.ThrowsAny(Of Exception)(Sub() d.File1.SelectedItem = "broken.gif")
+                                                           d.File1.SelectedItem = "PHOTO.JPG"
+                                                           Assert.True(d.COMMAND1.Enabled)
                                                            d.Drive1.Items.Add(IO.Path.Combine(h.Root, "no disk"))
                                                            Harness.AnswerMessage()
                                                            d.Drive1.SelectedIndex = d.Drive1.Items.Count - 1

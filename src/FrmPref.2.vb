@@ -13,7 +13,7 @@ Partial Friend Class FrmPref
         ' A PHVD of 1 means something was opened through SendString under PFLNAME. It is closed
         ' here and the flag is cleared, so the close is sent only once.
         If SHOKI.PHVD = 1 Then
-            SendString("close " & SHOKI.PFLNAME)
+            SendString("close """ & SHOKI.PFLNAME & """")
             SHOKI.PHVD = 0
         End If
 
@@ -81,7 +81,7 @@ Partial Friend Class FrmPref
     Public Sub maph_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles maph.Click
         Dim I As Short
         If SHOKI.PHVD = 1 Then
-            SendString("close " & SHOKI.PFLNAME)
+            SendString("close """ & SHOKI.PFLNAME & """")
         End If
         SHOKI.PHVD = 0
         If Command1.Visible = False Then
@@ -417,7 +417,7 @@ eeeee:
         Dim f, g As String
 
         If SHOKI.PHVD = 1 Then
-            SendString("close " & SHOKI.PFLNAME)
+            SendString("close """ & SHOKI.PFLNAME & """")
         End If
         SHOKI.PHVD = 0
         List1.Visible = False

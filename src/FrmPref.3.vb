@@ -163,7 +163,7 @@ Partial Friend Class FrmPref
         Dim ax, ay As Short
         If SHOKI.PHVD = 1 Then '連続画像表示があれば　ｖｂでｋｅｙ
             ' The close has to use the current PFLNAME, so it runs before the dialog replaces it.
-            SendString("close " & SHOKI.PFLNAME)
+            SendString("close """ & SHOKI.PFLNAME & """")
         End If
         SHOKI.PHVD = 0
         SHOKI.PMT = 1
@@ -192,9 +192,9 @@ Partial Friend Class FrmPref
             vgo.BringToFront()
             vstop.BringToFront()
             vpause.BringToFront()
-            SendString("open " & SHOKI.PFLNAME)
-            SendString("window " & SHOKI.PFLNAME & " handle " & image3.Handle.ToString)
-            SendString("play " & SHOKI.PFLNAME)
+            SendString("open """ & SHOKI.PFLNAME & """")
+            SendString("window """ & SHOKI.PFLNAME & """ handle " & image3.Handle.ToString)
+            SendString("play """ & SHOKI.PFLNAME & """")
         Else
             'バックで元画像の大きさで固定
             Image1.SizeMode = PictureBoxSizeMode.AutoSize
@@ -708,17 +708,17 @@ NDTA:
         ' VDOSA 1 means the video was paused, so it resumes. After a stop it is closed and
         ' reopened, attached to image3 again, and played from the start.
         If SHOKI.VDOSA = 1 Then
-            SendString("resume " & SHOKI.PFLNAME)
+            SendString("resume """ & SHOKI.PFLNAME & """")
         Else
-            SendString("close " & SHOKI.PFLNAME)
-            SendString("open " & SHOKI.PFLNAME)
-            SendString("window " & SHOKI.PFLNAME & " handle " & image3.Handle.ToString)
-            SendString("play " & SHOKI.PFLNAME)
+            SendString("close """ & SHOKI.PFLNAME & """")
+            SendString("open """ & SHOKI.PFLNAME & """")
+            SendString("window """ & SHOKI.PFLNAME & """ handle " & image3.Handle.ToString)
+            SendString("play """ & SHOKI.PFLNAME & """")
         End If
     End Sub
 	
     Private Sub vstop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles vstop.Click
-        SendString("stop " & SHOKI.PFLNAME)
+        SendString("stop """ & SHOKI.PFLNAME & """")
         vgo.Visible = True
         vpause.Visible = False
         vstop.Visible = False
@@ -728,7 +728,7 @@ NDTA:
     End Sub
 	
     Private Sub vpause_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles vpause.Click
-        SendString("pause " & SHOKI.PFLNAME)
+        SendString("pause """ & SHOKI.PFLNAME & """")
         vgo.Visible = True
         vstop.Visible = True
         vpause.Visible = False

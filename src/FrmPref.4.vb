@@ -16,7 +16,7 @@ Partial Friend Class FrmPref
         Dim j, k As Short
         ' Clearing PHVD after the close stops a later double-click from closing the same video
         ' again.
-        If PHVD = 1 Then SendString("close " & PFLNAME)
+        If PHVD = 1 Then SendString("close """ & PFLNAME & """")
         PHVD = 0
         If Command1.Visible = False Then
             List1.Visible = False

@@ -357,7 +357,7 @@ Partial Class FrmPref
     Sub endd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ENDD.Click
         ' PHVD = 1 means an MCI device is open under the alias PFLNAME, so it is closed before the
         ' form goes.
-        If PHVD = 1 Then SendString("close " & PFLNAME)
+        If PHVD = 1 Then SendString("close """ & PFLNAME & """")
         PHVD = 0
         Me.Close()
     End Sub

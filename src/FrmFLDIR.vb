@@ -275,9 +275,6 @@ L0:
 		SHOKI.JF = 0
 	End Sub
 	
-	Private Sub FrmFLDIR_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-		Me.Close()
-	End Sub
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         File1.Pattern = "*.jpg;*.jpeg;*bmp;*.gif;*.png"
         COMMAND1.Enabled = False

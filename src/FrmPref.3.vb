@@ -99,7 +99,6 @@ Partial Friend Class FrmPref
                 Refresh()
                 g.DrawLine(System.Drawing.Pens.Black, 0, Y, 720, Y)
                 g.DrawLine(System.Drawing.Pens.Black, X, 0, X, 540)
-                g.Dispose()
                 cmt.Text = "・地点移動→画面をクリックした所に●が移動　　地点の座標(" & CStr(SHOKI.AX) & "," & CStr(SHOKI.AY) & ")"
             End If
             ' List1 is checked before it is hidden below, so Command4 only appears if the list was
@@ -107,6 +106,7 @@ Partial Friend Class FrmPref
             If List1.Visible = True Then Command4.Visible = True
         End If
         List1.Visible = False
+        g.Dispose()
     End Sub
 	
     Private Sub Text1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseDown

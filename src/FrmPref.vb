@@ -432,8 +432,6 @@ Partial Class FrmPref
             DY = 0
         End If
 
-        Me.Close()
-
     End Sub
 
     Private Sub Image1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Image1.DoubleClick

@@ -1,3 +1,0 @@
-Partial Friend Class Frmgeojapan
-    Inherits System.Windows.Forms.Form
-End Class

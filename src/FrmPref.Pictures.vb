@@ -5,8 +5,6 @@ Partial Friend Class FrmPref
 	Inherits System.Windows.Forms.Form
 	
     Private Sub Image1_MouseMove(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.MouseEventArgs) Handles Image1.MouseMove
-        Dim X As Single = EventArgs.X
-        Dim Y As Single = EventArgs.Y
         Dim pointX, pointY As Short
         ' cmt is sent behind the image whenever the pointer is over the image area.
         cmt.SendToBack()
@@ -18,14 +16,14 @@ Partial Friend Class FrmPref
                 ' The drag is clamped between Image2.Width-Image1.Width and 0, so no gap opens at
                 ' either edge. The scroll values are the negated offsets, which keeps the bars in
                 ' step with the drag.
-                pointX = CShort(Image1.Left + X - SHOKI.DX)
+                pointX = Image1.Left + EventArgs.X - SHOKI.DX
                 If pointX < (Image2.Width - Image1.Width) Then
                     pointX = Image2.Width - Image1.Width
                 End If
                 If pointX > 0 Then
                     pointX = 0
                 End If
-                pointY = CShort(Image1.Top + Y - SHOKI.DY)
+                pointY = Image1.Top + EventArgs.Y - SHOKI.DY
                 If pointY < (Image2.Height - Image1.Height) Then
                     pointY = Image2.Height - Image1.Height
                 End If
@@ -45,11 +43,8 @@ Partial Friend Class FrmPref
     End Sub
 	
     Private Sub Image1_MouseDown(ByVal sender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Image1.MouseDown
-        Dim X As Single = eventArgs.X
-        Dim Y As Single = eventArgs.Y
-
-        SHOKI.DX = CShort(X)
-        SHOKI.DY = CShort(Y)
+        SHOKI.DX = eventArgs.X
+        SHOKI.DY = eventArgs.Y
 
         ' These controls are raised so they stay above Image1 while it is being dragged.
         kaku.BringToFront()
@@ -72,15 +67,13 @@ Partial Friend Class FrmPref
     End Sub
 	
     Private Sub mmap_MouseDown(ByVal sender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles mmap.MouseDown
-        ' MouseButtons.Left is &H100000, so Left gives 1 here, Right gives 2 and Middle gives 4.
-        ' Only the left button places a point.
-        Dim Button As Short = eventArgs.Button \ &H100000
         Dim X As Single = eventArgs.X
         Dim Y As Single = eventArgs.Y
         Dim g As Graphics
         Dim g_x, g_y As Short
         g = mmap.CreateGraphics
-        If Button = 1 Then
+        ' Only the left button places a point.
+        If eventArgs.Button = MouseButtons.Left Then
             If SHOKI.FF > 0 Then
                 SHOKI.AX = CShort(Int(X))
                 ' For example, a click at Y 100 is stored as AY 124.
@@ -153,7 +146,7 @@ Partial Friend Class FrmPref
         mesb(SHOKI.CHG).Text = SHOKI.A(SHOKI.CHG, 4)
         Dim Saveleng As Short = mesb(SHOKI.CHG).Width
         mesb(SHOKI.CHG).AutoSize = False
-        mesb(SHOKI.CHG).Height = (13)
+        mesb(SHOKI.CHG).Height = 13
         mesb(SHOKI.CHG).Width = Saveleng
     End Sub
 	
@@ -247,7 +240,7 @@ Partial Friend Class FrmPref
             mkaku.ForeColor = Color.Black
             syuku.ForeColor = Color.Black
             moto.ForeColor = Color.Silver
-            Me.Text = (SHOKI.PTNAME)
+            Me.Text = SHOKI.PTNAME
             SHOKI.HJNAME = SHOKI.PFLNAME
             If SHOKI.CHG > 0 Then 'データがある場合
                 ' The way back to the point image is only offered when a point is selected.
@@ -380,8 +373,8 @@ NDTA:
                 ' SKR is the zoom in tenths, so each step adds 0.2x. The loop stops once either
                 ' side passes 3000 or after 100 steps (SKR 210). For example, GENX 720 stops at
                 ' SKR 42, which gives width 3024.
-                Image1.Width = CShort((SHOKI.GENX * SHOKI.SKR)) \ 10
-                Image1.Height = CShort((SHOKI.GENY * SHOKI.SKR)) \ 10
+                Image1.Width = SHOKI.GENX * SHOKI.SKR \ 10
+                Image1.Height = SHOKI.GENY * SHOKI.SKR \ 10
                 If Image1.Width > 3000 Or Image1.Height > 3000 Then
                     Exit For
                 End If

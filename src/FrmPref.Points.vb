@@ -137,13 +137,6 @@ Partial Friend Class FrmPref
     End Sub
     Private Sub marub_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles marub.MouseDown
         Dim Index As Short = marub.GetIndex(eventSender)
-        ' MouseButtons.Left is &H100000 and Right is &H200000, so Button comes out as 1 for left
-        ' and 2 for right.
-        Dim Button As Short = eventArgs.Button \ &H100000
-        ' The Shift, Control and Alt flags divide down to 1, 2 and 4.
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = eventArgs.X
-        Dim Y As Single = eventArgs.Y
         Dim nax, nay As Short
         Dim GX, GY As Single
         ' Any failure below, including a missing picture file, jumps to eeeee. Resume Next then
@@ -205,7 +198,7 @@ Partial Friend Class FrmPref
         Command4.Visible = False
         ' A right click loads the picture but keeps it hidden and opens the task list next to the
         ' point instead.
-        If Button = 2 Then
+        If eventArgs.Button = MouseButtons.Right Then
             List1.Left = marub(SHOKI.CHG).Left + 15
             List1.Top = marub(SHOKI.CHG).Top + 10
             List1.Visible = True
@@ -260,10 +253,6 @@ eeeee:
     End Sub
     Private Sub mesb_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles mesb.MouseDown
         Dim Index As Short = mesb.GetIndex(eventSender)
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = eventArgs.X
-        Dim Y As Single = eventArgs.Y
         Dim nax, nay As Short
         Dim GX, GY As Single
         On Error GoTo eeeee
@@ -311,7 +300,7 @@ eeeee:
         SHOKI.MBN = SHOKI.A(Index, 6)
         Command1.Visible = False
         Command4.Visible = False
-        If Button = 2 Then
+        If eventArgs.Button = MouseButtons.Right Then
             List1.Left = marub(SHOKI.CHG).Left + 15
             List1.Top = marub(SHOKI.CHG).Top + 10
             List1.Visible = True

@@ -13,7 +13,7 @@ Partial Friend Class FrmPref
     ''' FF is 0.
     ''' </summary>
     Private Sub image3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles image3.DoubleClick
-        Dim j, k As Short
+        Dim j As Short
         ' Clearing PHVD after the close stops a later double-click from closing the same video
         ' again.
         If PHVD = 1 Then SendString("close """ & PFLNAME & """")

@@ -110,7 +110,7 @@ Partial Class FrmPref
         mesb(CHG).Text = BNNAME
         ' AutoSize is turned on only to measure the label's text width, then turned off so the
         ' height can be fixed at 13 while keeping that width.
-        J = CShort(mesb(CHG).Width)
+        J = mesb(CHG).Width
         mesb(CHG).AutoSize = False
         mesb(CHG).Height = 13
         mesb(CHG).Width = J
@@ -244,13 +244,12 @@ Partial Class FrmPref
     Private Sub kaku_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kaku.Click
 
         Dim DW, DH As Single
-        Dim WDIF, HDIF As Short
 
         ' These are the fractions of the image that sit at the view centre (360, 270) before
         ' zooming, used to keep that spot centred afterwards. For example, Left = -100 and Width =
         ' 1000 give DW = 0.46.
-        DW = CSng((360 - Image1.Left) / Image1.Width)
-        DH = CSng((270 - Image1.Top) / Image1.Height)
+        DW = (360 - Image1.Left) / Image1.Width
+        DH = (270 - Image1.Top) / Image1.Height
 
         ' Silver on either zoom-in button marks zoom-in as disabled.
         If kaku.ForeColor = System.Drawing.Color.Silver Or mkaku.ForeColor = System.Drawing.Color.Silver Then Exit Sub
@@ -308,8 +307,8 @@ Partial Class FrmPref
 
         ' Re-places the image so the fraction captured before zooming lands back at the view
         ' centre.
-        Image1.Left = CInt(CSng(360 - Image1.Width * DW))
-        Image1.Top = CInt(CSng(270 - Image1.Height * DH))
+        Image1.Left = CInt(360 - Image1.Width * DW)
+        Image1.Top = CInt(270 - Image1.Height * DH)
 
         ' An image that fits is centred instead, horizontally in the form and vertically within
         ' 580 px.
@@ -331,7 +330,7 @@ Partial Class FrmPref
         If MSU > 0 Then
             ' PH = 0 means the marks are showing and PH = 1 means they are hidden.
             If PH = 0 Then
-                Dim Z As Object
+                Dim Z As Short
                 For Z = 1 To MSU
                     marub(Z).Visible = False
                     mesb(Z).Visible = False
@@ -341,7 +340,7 @@ Partial Class FrmPref
                 PH = 1
             Else
 
-                Dim Z As Object
+                Dim Z As Short
                 For Z = 1 To MSU
                     marub(Z).Visible = True
                     mesb(Z).Visible = True
@@ -454,8 +453,8 @@ Partial Class FrmPref
                 SKR = 10
                 CHG = 0
                 Image1.SizeMode = PictureBoxSizeMode.StretchImage
-                Image1.Width = CInt(GENX)
-                Image1.Height = CInt(GENY)
+                Image1.Width = GENX
+                Image1.Height = GENY
 
                 VScroll4.Visible = False
                 HScroll1.Visible = False

@@ -90,38 +90,38 @@ L0:
         h = Image1.Height
         Image1.SizeMode = PictureBoxSizeMode.StretchImage
 
-        ' Large images fit the 130x100 box by the larger ratio, e.g. 400x200 gives waritai 3.08 and
+        ' Large images fit the 130x100 box by the larger ratio, e.g. 400x200 gives warix 3.08 and
         ' a 130x65 preview.
         If w > 168 Or h > 100 Then
-			Dim waritai As Single
-			Dim wariw As Single
-            waritai = w / 130
-            wariw = h / 100
+			Dim warix As Single
+			Dim wariy As Single
+            warix = w / 130
+            wariy = h / 100
             'w＞h    1.3:1
-            If waritai > wariw Then
+            If warix > wariy Then
                 Image1.Width = 130
-                Image1.Height = h / waritai
+                Image1.Height = h / warix
             Else
                 '2:3
-                Image1.Width = w / wariw
+                Image1.Width = w / wariy
                 Image1.Height = 100
             End If
 
         Else
             '168,100
-            Dim waritai As Single
-            Dim wariw As Single
+            Dim warix As Single
+            Dim wariy As Single
             ' Small images are enlarged by the smaller ratio, e.g. 100x50 gives 1.3 and 2, so the
             ' preview is 130x65.
-            waritai = 130 / w
-            wariw = 100 / h
+            warix = 130 / w
+            wariy = 100 / h
             '1：1.3
-            If waritai < wariw Then
+            If warix < wariy Then
                 Image1.Width = 130
-                Image1.Height = h * waritai
+                Image1.Height = h * warix
             Else
                 '3:2
-                Image1.Width = w * wariw
+                Image1.Width = w * wariy
                 Image1.Height = 100
             End If
 

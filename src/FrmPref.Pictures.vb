@@ -428,7 +428,7 @@ NDTA:
 
     End Sub
 	
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pgo.Click
+    Private Sub pgo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pgo.Click
         Dim zx, zy As Single
         Dim ax, ay As Short
         ' JF runs from 1 to FN and wraps past the end back to 1.

@@ -139,9 +139,9 @@ Partial Friend Class FrmPref
         Dim Index As Short = marub.GetIndex(eventSender)
         Dim nax, nay As Short
         Dim GX, GY As Single
-        ' Any failure below, including a missing picture file, jumps to eeeee. Resume Next then
+        ' Any failure below, including a missing picture file, jumps to NDTA. Resume Next then
         ' carries on with the statement after the one that failed.
-        On Error GoTo eeeee
+        On Error GoTo NDTA
 
         Me.Cursor = Cursors.WaitCursor
         ' CHG keeps the selected point, and the task list is placed beside marub(CHG).
@@ -236,13 +236,13 @@ Partial Friend Class FrmPref
             kaku.ForeColor = System.Drawing.Color.Black
             mkaku.ForeColor = System.Drawing.Color.Black
             syuku.ForeColor = System.Drawing.Color.Black
-            Moto.ForeColor = System.Drawing.Color.Silver
+            moto.ForeColor = System.Drawing.Color.Silver
             ' HJNAME lets the zoom steps reload the same file.
             SHOKI.HJNAME = SHOKI.PFLNAME
         End If
         Me.Cursor = Cursors.Arrow
         Exit Sub
-eeeee:
+NDTA:
         ' If white.png loads, the code that follows sizes the frame from it, and the zoom steps
         ' reload it through PFLNAME.
         SHOKI.PFLNAME = CurDir() & "\predata\white.png"
@@ -255,7 +255,7 @@ eeeee:
         Dim Index As Short = mesb.GetIndex(eventSender)
         Dim nax, nay As Short
         Dim GX, GY As Single
-        On Error GoTo eeeee
+        On Error GoTo NDTA
         SHOKI.CHG = Index
         Me.Cursor = Cursors.WaitCursor
         List1.Visible = False
@@ -337,12 +337,12 @@ eeeee:
             kaku.ForeColor = System.Drawing.Color.Black
             mkaku.ForeColor = System.Drawing.Color.Black
             syuku.ForeColor = System.Drawing.Color.Black
-            Moto.ForeColor = System.Drawing.Color.Silver
+            moto.ForeColor = System.Drawing.Color.Silver
             SHOKI.HJNAME = SHOKI.PFLNAME
         End If
         Me.Cursor = Cursors.Arrow
         Exit Sub
-eeeee:
+NDTA:
         SHOKI.PFLNAME = CurDir() & "\predata\white.png"
         ShowPicture(Image1, SHOKI.PFLNAME)
         MessageBox.Show("フォルダ(" & SHOKI.KENNAME & ")に画像データがありません", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
@@ -491,7 +491,7 @@ eeeee:
         syuku.Visible = False
         moto.Visible = False
         mkaku.Visible = False
-        Moto.ForeColor = System.Drawing.Color.Silver
+        moto.ForeColor = System.Drawing.Color.Silver
 
         glist.Items.Clear()
         glist.Text = "画像リスト"
@@ -572,30 +572,30 @@ eeeee:
     End Sub
 
     Private Sub HScroll1_Change(ByVal newScrollValue As Integer)
-        Scroll_Renamed()
+        ScrollImage1()
     End Sub
-    Private Sub Scroll_Renamed()
+    Private Sub ScrollImage1()
         ' The negative scroll value shifts the image left or up. X is scaled by 707/698.272, so a
         ' value of 100 gives about -101 pixels, while Y is 1:1. The size arguments are ignored
         ' because only Location is set.
         Image1.SetBounds(VB6.ToPixelsUserX(-HScroll1.Value, 0, 698.272, 707), VB6.ToPixelsUserY(-VScroll4.Value, 0, 525, 525), 0, 0, Windows.Forms.BoundsSpecified.Location)
     End Sub
-    Private Sub HScroll1_Scroll_Renamed(ByVal newScrollValue As Integer)
-        Scroll_Renamed()
+    Private Sub HScroll1_ThumbTrack(ByVal newScrollValue As Integer)
+        ScrollImage1()
     End Sub
 
     Private Sub VScroll4_Change(ByVal newScrollValue As Integer)
-        Scroll_Renamed()
+        ScrollImage1()
     End Sub
-    Private Sub VScroll4_Scroll_Renamed(ByVal newScrollValue As Integer)
-        Scroll_Renamed()
+    Private Sub VScroll4_ThumbTrack(ByVal newScrollValue As Integer)
+        ScrollImage1()
     End Sub
     Private Sub HScroll1_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles HScroll1.Scroll
         ' Arrow and page clicks move the image only at the EndScroll that follows them.
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
 
-                HScroll1_Scroll_Renamed(eventArgs.NewValue)
+                HScroll1_ThumbTrack(eventArgs.NewValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
 
                 HScroll1_Change(eventArgs.NewValue)
@@ -605,7 +605,7 @@ eeeee:
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
 
-                VScroll4_Scroll_Renamed(eventArgs.NewValue)
+                VScroll4_ThumbTrack(eventArgs.NewValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
 
                 VScroll4_Change(eventArgs.NewValue)
@@ -613,11 +613,11 @@ eeeee:
     End Sub
     Private Sub syuku_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles syuku.Click
 
-        Dim MIDDLEX, Middley As Single
+        Dim MIDDLEX, MIDDLEY As Single
         ' The fraction of the image under the view centre (360,270) is taken before resizing. For
         ' example, a Left of -180 and a Width of 1440 give 0.375.
         MIDDLEX = (360 - Image1.Left) / Image1.Width
-        Middley = (270 - Image1.Top) / Image1.Height
+        MIDDLEY = (270 - Image1.Top) / Image1.Height
         ' A silver caption marks this button as disabled.
         If syuku.ForeColor = System.Drawing.Color.Silver Then
 
@@ -671,7 +671,7 @@ eeeee:
         pback.BringToFront()
         pgo.BringToFront()
         kaku.ForeColor = System.Drawing.Color.Black
-        Moto.ForeColor = System.Drawing.Color.Black
+        moto.ForeColor = System.Drawing.Color.Black
         mkaku.ForeColor = System.Drawing.Color.Black
         ' The default is a centred overhang. For example, a width of 1008 gives a Left of -144.
         Image1.Left = -(Image1.Width - 720) \ 2
@@ -681,7 +681,7 @@ eeeee:
         ' The position is then clamped so no edge gap shows.
         If SHOKI.SKR > 10 Then
             Image1.Left = CInt(360 - Image1.Width * MIDDLEX)
-            Image1.Top = CInt(270 - Image1.Height * Middley)
+            Image1.Top = CInt(270 - Image1.Height * MIDDLEY)
             If Image1.Left > 0 Then Image1.Left = 0
             If Image1.Top > 0 Then Image1.Top = 0
             If 720 - Image1.Width > Image1.Left Then Image1.Left = 720 - Image1.Width
@@ -697,7 +697,7 @@ eeeee:
             Image1.Top = 24
         End If
         ' At 100% the 元 button is greyed out.
-        If SHOKI.SKR = 10 Then Moto.ForeColor = System.Drawing.Color.Silver
+        If SHOKI.SKR = 10 Then moto.ForeColor = System.Drawing.Color.Silver
 
     End Sub
 

@@ -131,7 +131,7 @@ L0:
         Image1.Visible = True
 
         ' Clears the red colour left by an earlier rejection.
-        Label3.ForeColor = System.Drawing.ColorTranslator.FromOle(0)
+        Label3.ForeColor = System.Drawing.ColorTranslator.FromOle(vbBlack)
 
 
         Dim n As Short

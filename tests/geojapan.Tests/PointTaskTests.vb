@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 15: the tasks of the list that a right click on a point opens, on an area of three points.
+''' The tasks of the list that a right click on a point opens, on an area of three points.
 ''' </summary>
 Public Class PointTaskTests
 

@@ -70,7 +70,6 @@ Partial Friend Class FrmPref
         Dim X As Single = eventArgs.X
         Dim Y As Single = eventArgs.Y
         Dim g As Graphics
-        Dim g_x, g_y As Short
         g = mmap.CreateGraphics
         ' Only the left button places a point.
         If eventArgs.Button = MouseButtons.Left Then
@@ -78,14 +77,6 @@ Partial Friend Class FrmPref
                 SHOKI.AX = CShort(Int(X))
                 ' For example, a click at Y 100 is stored as AY 124.
                 SHOKI.AY = CShort(Int(Y) + 24)
-                g_x = SHOKI.AX + 20
-                g_y = SHOKI.AY + 20
-                If (SHOKI.AX + 20) > 670 Then
-                    g_x = 640
-                End If
-                If (SHOKI.AY + 20) > 510 Then
-                    g_y = 510
-                End If
                 Command1.Visible = True
                 ' The crosshair is drawn after Refresh, because a repaint issued afterwards would
                 ' wipe it.

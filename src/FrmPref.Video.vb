@@ -4,10 +4,6 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class FrmPref
     Inherits System.Windows.Forms.Form
 
-#Region "Windows フォーム デザイナによる生成コード "
-
-#End Region
-
     ''' <summary>
     ''' Any open video is always closed; the map view is restored only while Command1 is hidden and
     ''' FF is 0.

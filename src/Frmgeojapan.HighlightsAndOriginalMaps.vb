@@ -1,19 +1,16 @@
 Partial Class Frmgeojapan
     Inherits System.Windows.Forms.Form
-#Region "Windows フォーム デザイナで生成されたコード "
-
-#End Region
 
     ''' <summary>
-    ''' Shared by all 47 region pictures. Every highlight is hidden first, then only the one
-    ''' matching the sender is shown, so moving from one region to another leaves a single region
-    ''' lit.
+    ''' Shared by all 47 prefecture pictures. Every highlight is hidden first, then only the one
+    ''' matching the sender is shown, so moving from one prefecture to another leaves a single
+    ''' prefecture lit.
     ''' </summary>
     Private Sub keng_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles keng1.MouseMove, keng2.MouseMove, keng3.MouseMove, keng4.MouseMove, keng5.MouseMove, keng6.MouseMove, keng7.MouseMove, keng8.MouseMove, keng9.MouseMove, keng10.MouseMove, keng11.MouseMove, keng12.MouseMove, keng13.MouseMove, keng14.MouseMove, keng15.MouseMove, keng16.MouseMove, keng17.MouseMove, keng18.MouseMove, keng19.MouseMove, keng20.MouseMove, keng21.MouseMove, keng22.MouseMove, keng23.MouseMove, keng24.MouseMove, keng25.MouseMove, keng26.MouseMove, keng27.MouseMove, keng28.MouseMove, keng29.MouseMove, keng30.MouseMove, keng31.MouseMove, keng32.MouseMove, keng33.MouseMove, keng34.MouseMove, keng35.MouseMove, keng36.MouseMove, keng37.MouseMove, keng38.MouseMove, keng39.MouseMove, keng40.MouseMove, keng41.MouseMove, keng42.MouseMove, keng43.MouseMove, keng44.MouseMove, keng45.MouseMove, keng46.MouseMove, keng47.MouseMove
 
 
         Dim i As Int16
-        ' Hides highlights 1 through SHOKI.KENSU, so the previous region's highlight goes off
+        ' Hides highlights 1 through SHOKI.KENSU, so the previous prefecture's highlight goes off
         ' before the current one is turned on.
         For i = 1 To SHOKI.KENSU
             kencg.Item(i).Visible = False
